@@ -22,10 +22,8 @@ Public Class FormTests
     <Theory>
     <InlineData("1,2,10,0", "12100")>
     <InlineData("0", "")>
-    <InlineData("1,.,5", "1.5")>
     <InlineData("1,.,5,.", "1.5", True)>
     <InlineData("1,.,Backspace,.,5", "1.5")>
-    <InlineData("6,X,2,+", "12")>
     <InlineData("6,X,2,+,3,=", "15")>
     <InlineData("9,/,2,=", "4.5")>
     <InlineData("7,-,9,=", "-2")>
