@@ -15,6 +15,12 @@ Public Class frmCalculator
     ''' appended to it.
     ''' </summary>
     Dim InputStatus As Boolean = False
+    ''' <summary>
+    ''' True when the last result shown is a total, False after Sq root or 1/x. With InputStatus it
+    ''' means the display is a total that is already folded in, so another operator only changes the
+    ''' pending operation, and the sign switch leaves it alone.
+    ''' </summary>
+    Dim TotalShown As Boolean = False
     Dim ClearCalc As Boolean = Nothing
 
     Dim OperandHolder1 As Double
@@ -61,25 +67,29 @@ Public Class frmCalculator
         txtCalcEntryResult.Text = Me.OperandHolder1
 
         Me.InputStatus = True
+        Me.TotalShown = True
 
     End Sub
 
 #Region "Numbers"
 
     Private Sub btn0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn0.Click
-        ' Zero is only ever appended. On an empty entry or right after a result it does nothing,
-        ' so no leading zero is typed.
         If Me.InputStatus = False Then
-            If txtCalcEntryResult.Text.Length < 1 Then
-            Else
-                txtCalcEntryResult.Text &= btn0.Text
-            End If
+            txtCalcEntryResult.Text &= btn0.Text
+        Else
+            txtCalcEntryResult.Text = btn0.Text
+            Me.InputStatus = False
         End If
     End Sub
 
     Private Sub btnDecimal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDecimal.Click
         If Me.DecimalButtonClicked = False Then
             Me.DecimalButtonClicked = True
+            ' A point on an empty entry or right after a result starts a new entry "0.".
+            If Me.InputStatus = True OrElse txtCalcEntryResult.Text.Length = 0 Then
+                txtCalcEntryResult.Text = btn0.Text
+                Me.InputStatus = False
+            End If
             txtCalcEntryResult.Text &= "."
         Else
             MsgBox("Error: You can only have one decimal point in a single calculation.", vbOKOnly + vbCritical, "Error")
@@ -189,11 +199,12 @@ Public Class frmCalculator
         End If
 
         ' The first operator only stores the entry. Later ones first fold in the pending
-        ' operation, which CalculateTotals reads before CurrentFunction is overwritten below.
+        ' operation, which CalculateTotals reads before CurrentFunction is overwritten below,
+        ' unless the display is the total that the previous operator already folded in.
         If Me.CurrentFunction = String.Empty Then
             Me.OperandHolder1 = txtCalcEntryResult.Text
             txtCalcEntryResult.Text = String.Empty
-        Else
+        ElseIf Me.InputStatus = False OrElse Me.TotalShown = False Then
             Me.CalculateTotals()
         End If
 
@@ -210,7 +221,7 @@ Public Class frmCalculator
         If Me.CurrentFunction = String.Empty Then
             Me.OperandHolder1 = txtCalcEntryResult.Text
             txtCalcEntryResult.Text = String.Empty
-        Else
+        ElseIf Me.InputStatus = False OrElse Me.TotalShown = False Then
             Me.CalculateTotals()
         End If
 
@@ -226,7 +237,7 @@ Public Class frmCalculator
         If Me.CurrentFunction = String.Empty Then
             Me.OperandHolder1 = txtCalcEntryResult.Text
             txtCalcEntryResult.Text = String.Empty
-        Else
+        ElseIf Me.InputStatus = False OrElse Me.TotalShown = False Then
             Me.CalculateTotals()
         End If
 
@@ -242,7 +253,7 @@ Public Class frmCalculator
         If Me.CurrentFunction = String.Empty Then
             Me.OperandHolder1 = txtCalcEntryResult.Text
             txtCalcEntryResult.Text = String.Empty
-        Else
+        ElseIf Me.InputStatus = False OrElse Me.TotalShown = False Then
             Me.CalculateTotals()
         End If
 
@@ -251,8 +262,8 @@ Public Class frmCalculator
     End Sub
 
     Private Sub btnEquals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEquals.Click
-        ' Also does nothing while the held total is zero.
-        If txtCalcEntryResult.Text.Length = 0 OrElse Me.OperandHolder1 = 0 Then
+        ' Also does nothing while no operation is pending.
+        If txtCalcEntryResult.Text.Length = 0 OrElse Me.CurrentFunction = String.Empty Then
             exit sub
         End If
         Me.CalculateTotals()
@@ -297,7 +308,7 @@ Public Class frmCalculator
         If Me.CurrentFunction = String.Empty Then
             Me.OperandHolder1 = txtCalcEntryResult.Text
             txtCalcEntryResult.Text = String.Empty
-        Else
+        ElseIf Me.InputStatus = False OrElse Me.TotalShown = False Then
             Me.CalculateTotals()
         End If
 
@@ -315,11 +326,14 @@ Public Class frmCalculator
         Me.Memory = System.Math.Sqrt(Me.Memory)
         txtCalcEntryResult.Text = Me.Memory
         Me.DecimalButtonClicked = False
+        ' The result is the pending entry: the next digit replaces it, the next operator folds it in.
+        Me.InputStatus = True
+        Me.TotalShown = False
     End Sub
 
     Private Sub btnSignSwitch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSignSwitch.Click
-        ' Acts only while an entry is being typed. Right after a result it does nothing.
-        If Me.InputStatus = False Then
+        ' Acts only on an entry or a Sq root or 1/x result. Right after a total it does nothing.
+        If Me.InputStatus = False OrElse Me.TotalShown = False Then
             If txtCalcEntryResult.Text.Length <= 0 Then
                 Exit Sub
             End If
@@ -341,6 +355,8 @@ Public Class frmCalculator
         Me.Memory = 1 / Me.Memory
         txtCalcEntryResult.Text = Me.Memory
         Me.DecimalButtonClicked = False
+        Me.InputStatus = True
+        Me.TotalShown = False
     End Sub
 
     Private Sub btnBackspace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBackspace.Click
@@ -357,6 +373,8 @@ Public Class frmCalculator
         End If
         Dim CalcLength As Integer = txtCalcEntryResult.Text.Length
         txtCalcEntryResult.Text = txtCalcEntryResult.Text.Remove(CalcLength - 1, 1)
+        ' A lone minus sign is no number, so it goes with the last digit.
+        If txtCalcEntryResult.Text = "-" Then txtCalcEntryResult.Text = String.Empty
 
     End Sub
 #End Region

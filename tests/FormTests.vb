@@ -21,7 +21,9 @@ Public Class FormTests
 
     <Theory>
     <InlineData("1,2,10,0", "12100")>
-    <InlineData("0", "")>
+    <InlineData("5,X,0,=", "0")>
+    <InlineData("9,/,2,=,.,5", "0.5")>
+    <InlineData(".,+,1,=", "1")>
     <InlineData("1,.,5,.", "1.5", True)>
     <InlineData("1,.,Backspace,.,5", "1.5")>
     <InlineData("6,X,2,+,3,=", "15")>
@@ -29,13 +31,21 @@ Public Class FormTests
     <InlineData("7,-,9,=", "-2")>
     <InlineData("+,2,+,2,=", "4")>
     <InlineData("5,+,=", "")>
+    <InlineData("5,-,5,-,3,=", "-3")>
+    <InlineData("2,+,3,+,-,1,=", "4")>
+    <InlineData("2,+,9,Sq root,+", "5")>
     <InlineData("4,+,4,Enter", "8")>
     <InlineData("2,X^,3,=", "8")>
     <InlineData("9,Sq root", "3")>
+    <InlineData("2,Sq root,.,5", "0.5")>
+    <InlineData("9,Sq root,0", "0")>
     <InlineData("5,+ <--> -", "-5")>
+    <InlineData("9,Sq root,+ <--> -", "-3")>
     <InlineData("2,+,3,=,+ <--> -", "5")>
     <InlineData("4,1/x", "0.25")>
+    <InlineData("4,1/x,2", "2")>
     <InlineData("1,2,3,Backspace", "12")>
+    <InlineData("5,+ <--> -,Backspace,+", "")>
     <InlineData("5,+,3,Clear last,4,=", "9")>
     <InlineData("5,+,3,Clear all,2,+,2,=", "4")>
     Public Sub ShowsTheEntry(keys As String, expected As String, Optional errorBox As Boolean = False)
