@@ -297,10 +297,9 @@ Public Class frmCalculator
 #Region "Special Functions"
 
     ''' <summary>
-    ''' Despite the name, this queues a general power. The next entry is the exponent: 2 X^ 3 =
-    ''' gives Pow(2, 3) = 8.
+    ''' Queues a power. The next entry is the exponent: 2 X^ 3 = gives Pow(2, 3) = 8.
     ''' </summary>
-    Private Sub btnSquare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSquare.Click
+    Private Sub btnPower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPower.Click
         If txtCalcEntryResult.Text.Length = 0 Then
             exit sub
         End If
