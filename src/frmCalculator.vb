@@ -27,7 +27,6 @@ Public Class frmCalculator
     Dim OperandHolder2 As Double
 
     Dim CurrentNumber As Double = Nothing
-    Dim Memory As Double = Nothing
 
     ''' <summary>
     ''' Starts as Nothing. In Visual Basic, comparing Nothing with String.Empty gives True, so the
@@ -319,11 +318,8 @@ Public Class frmCalculator
         If txtCalcEntryResult.Text.Length = 0 Then
             exit sub
         End If
-        ' Memory is only scratch space here. A negative entry gives NaN from Math.Sqrt, and that
-        ' text is then displayed.
-        Me.Memory = txtCalcEntryResult.Text
-        Me.Memory = System.Math.Sqrt(Me.Memory)
-        txtCalcEntryResult.Text = Me.Memory
+        ' A negative entry gives NaN from Math.Sqrt, and that text is then displayed.
+        txtCalcEntryResult.Text = System.Math.Sqrt(txtCalcEntryResult.Text)
         Me.DecimalButtonClicked = False
         ' The result is the pending entry: the next digit replaces it, the next operator folds it in.
         Me.InputStatus = True
@@ -337,9 +333,7 @@ Public Class frmCalculator
                 Exit Sub
             End If
 
-            Me.Memory = -1 * txtCalcEntryResult.Text ' changes the sign (if "-" then + , if "+" then - )
-
-            txtCalcEntryResult.Text = Me.Memory ' prints result
+            txtCalcEntryResult.Text = -1 * txtCalcEntryResult.Text ' changes the sign (if "-" then + , if "+" then - )
 
            
         End If
@@ -349,10 +343,8 @@ Public Class frmCalculator
         If txtCalcEntryResult.Text.Length = 0 Then
             exit sub
         End If
-        Me.Memory = txtCalcEntryResult.Text
         ' Double division does not throw. An entry of 0 gives Infinity, which is shown as text.
-        Me.Memory = 1 / Me.Memory
-        txtCalcEntryResult.Text = Me.Memory
+        txtCalcEntryResult.Text = 1 / txtCalcEntryResult.Text
         Me.DecimalButtonClicked = False
         Me.InputStatus = True
         Me.TotalShown = False
